@@ -12,8 +12,8 @@ Public Class MJIH_01
         Get
             ' Three slots, but only slot 0 is filled here. The others stay Nothing, and appending
             ' Nothing adds no text, so the result is exactly slot 0's text.
-            Dim workInts(2) As String
-            workInts(0) = "1,MJ090001,U+1B002,,900010,,K010010010,,,,,,安・あ・・/" &
+            Dim slots(2) As String
+            slots(0) = "1,MJ090001,U+1B002,,900010,,K010010010,,,,,,安・あ・・/" &
 "2,MJ090003,U+1B003,,900030,,K010030010,,,,,,愛・あ・・/" &
 "3,MJ090004,U+1B004,,900020,,K010040010,,,,,,阿・あ・・/" &
 "4,MJ090002,U+1B005,,,,K010020010,,,,,,惡・あ・を・/" &
@@ -302,11 +302,8 @@ Public Class MJIH_01
             ' Joins the slots in index order. Nothing slots contribute no text, so no separator or
             ' placeholder is added for them.
             Dim sb As New System.Text.StringBuilder
-            ' This is the last valid index, 2 for a three-slot array, because the loop bound is
-            ' inclusive.
-            Dim lMax As Integer = workInts.Length - 1
-            For i As Integer = 0 To lMax
-                sb.Append(workInts(i))
+            For i As Integer = 0 To slots.Length - 1
+                sb.Append(slots(i))
             Next
             ' A new string is returned on every access. Changing it does not affect the table.
             Return sb.ToString()
