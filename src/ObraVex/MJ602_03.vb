@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 Namespace ObraVex
 Partial Public Class MJ602_03
 
